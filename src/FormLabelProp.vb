@@ -88,7 +88,7 @@ Public Class FormLabelProp
         ' 10.
         w = PanelBackPreview.Width - 4
         h = PanelBackPreview.Height - 4
-        If m_objW > PanelBackPreview.Width Or m_ObjH > h Then
+        If m_objW > w Or m_ObjH > h Then
             ' Scale to the smallest and rond ???
             Call GetBestFitRect(m_objW, m_ObjH, w, h, x, y, rw, rh)
         Else
