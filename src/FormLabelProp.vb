@@ -9,7 +9,7 @@ Public Class FormLabelProp
     Inherits Form
 
     ''' <summary>
-    ''' These values match the Case 0, 1 and 2 branches in OnActivated. A textstyle outside 0 to 2
+    ''' The values of OBJBut.Label.textstyle. In OnActivated, a textstyle outside TS_MIN to TS_MAX
     ''' leaves the radios as the designer set them.
     ''' </summary>
     Const TS_ENGRAVED As Integer = 0
@@ -340,17 +340,17 @@ Public Class FormLabelProp
 
         ' Raised font type style
         Select Case m_labelUp.textstyle
-            Case 0
+            Case TS_ENGRAVED
                 radEngravedRaised.Checked = True
                 radEmbossedRaised.Checked = False
                 radNoneRaised.Checked = False
 
-            Case 1
+            Case TS_NONE
                 radEngravedRaised.Checked = False
                 radEmbossedRaised.Checked = False
                 radNoneRaised.Checked = True
 
-            Case 2
+            Case TS_EMBOSSED
                 radEngravedRaised.Checked = False
                 radEmbossedRaised.Checked = True
                 radNoneRaised.Checked = False
@@ -366,15 +366,15 @@ Public Class FormLabelProp
         txtLeftPressed.Text = m_labelDown.dx
         txtTopPressed.Text = m_labelDown.dy
         Select Case m_labelDown.textstyle
-            Case 0
+            Case TS_ENGRAVED
                 radEngravedPressed.Checked = True
                 radEmbossedPressed.Checked = False
                 radNonePressed.Checked = False
-            Case 1
+            Case TS_NONE
                 radEngravedPressed.Checked = False
                 radEmbossedPressed.Checked = False
                 radNonePressed.Checked = True
-            Case 2
+            Case TS_EMBOSSED
                 radEngravedPressed.Checked = False
                 radEmbossedPressed.Checked = True
                 radNonePressed.Checked = False
@@ -390,15 +390,15 @@ Public Class FormLabelProp
         txtTopOver.Text = CStr(m_labelOver.dy)
 
         Select Case m_labelOver.textstyle
-            Case 0
+            Case TS_ENGRAVED
                 radEngravedOver.Checked = True
                 radEmbossedOver.Checked = False
                 radNoneOver.Checked = False
-            Case 1
+            Case TS_NONE
                 radEngravedOver.Checked = False
                 radEmbossedOver.Checked = False
                 radNoneOver.Checked = True
-            Case 2
+            Case TS_EMBOSSED
                 radEngravedOver.Checked = False
                 radEmbossedOver.Checked = True
                 radNoneOver.Checked = False
