@@ -132,7 +132,7 @@ Public Class FormLabelProp
         m_button.DrawOver(e.Graphics, 0, 0, PanelPreviewOver.Width, PanelPreviewOver.Height, True)
     End Sub
 
-    Private Sub txtButTextRaised_TextChanged(sender As Object, e As System.EventArgs) Handles txtRaised.TextChanged
+    Private Sub txtRaised_TextChanged(sender As Object, e As System.EventArgs) Handles txtRaised.TextChanged
         m_labelUp.text = txtRaised.Text
         UpdatePreviewRaised()
     End Sub
@@ -145,7 +145,7 @@ Public Class FormLabelProp
     End Sub
 
 
-    Private Sub lmTextPosRaised_PositionChanged() Handles LmTextPosRaised.PositionChanged
+    Private Sub LmTextPosRaised_PositionChanged() Handles LmTextPosRaised.PositionChanged
         If Not m_blnInitDone Then Return
         m_labelUp.position = Me.LmTextPosRaised.Position
         UpdatePreviewRaised()
@@ -178,7 +178,7 @@ Public Class FormLabelProp
         UpdatePreviewRaised()
     End Sub
 
-    Private Sub txtButTextPressed_TextChanged(sender As Object, e As System.EventArgs) Handles txtPressed.TextChanged
+    Private Sub txtPressed_TextChanged(sender As Object, e As System.EventArgs) Handles txtPressed.TextChanged
         m_labelDown.text = txtPressed.Text
         UpdatePreviewPressed()
     End Sub
@@ -229,7 +229,7 @@ Public Class FormLabelProp
         UpdatePreviewPressed()
     End Sub
 
-    Private Sub txtButTextOver_TextChanged(sender As Object, e As System.EventArgs) Handles txtOver.TextChanged
+    Private Sub txtOver_TextChanged(sender As Object, e As System.EventArgs) Handles txtOver.TextChanged
         m_labelOver.text = txtOver.Text
         UpdatePreviewOver()
     End Sub
@@ -278,7 +278,7 @@ Public Class FormLabelProp
         UpdatePreviewOver()
     End Sub
 
-    Private Sub PressCheckUseRaiseText_CheckedChanged(sender As Object, e As System.EventArgs) Handles PressCheckUseRaisedText.CheckedChanged
+    Private Sub PressCheckUseRaisedText_CheckedChanged(sender As Object, e As System.EventArgs) Handles PressCheckUseRaisedText.CheckedChanged
         ' Edits go straight into m_button and its labels as the controls change. Nothing in this
         ' class puts the old values back when the dialog is cancelled.
         m_button.m_DownUseTxtUpText = PressCheckUseRaisedText.Checked
@@ -292,13 +292,13 @@ Public Class FormLabelProp
         UpdatePreviewPressed()
     End Sub
 
-    Private Sub OverCheckUseRaiseText_CheckedChanged(sender As Object, e As System.EventArgs) Handles OverCheckUseRaisedText.CheckedChanged
+    Private Sub OverCheckUseRaisedText_CheckedChanged(sender As Object, e As System.EventArgs) Handles OverCheckUseRaisedText.CheckedChanged
         m_button.m_OverUseTxtUpText = OverCheckUseRaisedText.Checked
         Me.OverPanTxtRaisedText.Enabled = Not OverCheckUseRaisedText.Checked
         UpdatePreviewOver()
     End Sub
 
-    Private Sub OverCheckUseRaiseSetting_CheckedChanged(sender As Object, e As System.EventArgs) Handles OverCheckUseRaisedTextSettings.CheckedChanged
+    Private Sub OverCheckUseRaisedTextSettings_CheckedChanged(sender As Object, e As System.EventArgs) Handles OverCheckUseRaisedTextSettings.CheckedChanged
         m_button.m_OverUseTxtUpSetting = OverCheckUseRaisedTextSettings.Checked
         Me.OverPanTxtRaisedSetting.Enabled = Not OverCheckUseRaisedTextSettings.Checked
         UpdatePreviewOver()
