@@ -68,12 +68,12 @@ Public Class FormLabelProp
         UpdatePreviewPressed()
         UpdatePreviewOver()
     End Sub
-    'call this to update panel and raised text button
+    'Call this to update the pressed preview panel
     Private Sub UpdatePreviewPressed()
         PanelPreviewPressed.Invalidate()
         PanelPreviewPressed.Update()
     End Sub
-    'call this to update panel and raised text button
+    'Call this to update the hover preview panel
     Private Sub UpdatePreviewOver()
         PanelPreviewOver.Invalidate()
         PanelPreviewOver.Update()
@@ -413,5 +413,4 @@ Public Class FormLabelProp
         m_blnInitDone = True
 
     End Sub
-    ' End of class
 End Class
